@@ -15,7 +15,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Label2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
         Dim i As Integer
         For i = 1 To 1000 Step 1
             If i = 1000 Then Label2.Visible = True
